@@ -24,25 +24,26 @@ Continue to Step 2")
             'if the user wants to use the dice roll method
         ElseIf rdbDiceRoll.Checked = True Then
             'get 6 random rolls
+            Randomize()
             Dim w As Integer
-            ' Rnd returns a value in [0, 1), so each result falls between 3 and 21. For example,
-            ' Rnd 0.5 gives Ceiling(9) + 3 = 12.
-            w = Math.Ceiling(Rnd() * 18) + 3
+            ' Rnd returns a value in [0, 1), so each result falls between 3 and 18. For example,
+            ' Rnd 0.5 gives Int(8) + 3 = 11.
+            w = Int(Rnd() * 16) + 3
             w = w.ToString
             Dim x As Integer
-            x = Math.Ceiling(Rnd() * 18) + 3
+            x = Int(Rnd() * 16) + 3
             x = x.ToString
             Dim y As Integer
-            y = Math.Ceiling(Rnd() * 18) + 3
+            y = Int(Rnd() * 16) + 3
             y = y.ToString
             Dim z As Integer
-            z = Math.Ceiling(Rnd() * 18) + 3
+            z = Int(Rnd() * 16) + 3
             z = z.ToString
             Dim a As Integer
-            a = Math.Ceiling(Rnd() * 18) + 3
+            a = Int(Rnd() * 16) + 3
             a = a.ToString
             Dim b As Integer
-            b = Math.Ceiling(Rnd() * 18) + 3
+            b = Int(Rnd() * 16) + 3
             b = b.ToString
 
             MessageBox.Show("Dice rolls are 4d6, take away the smallest, and add the other 3.
