@@ -89,8 +89,8 @@ Public Class FormTests
             Dim shown = Click(form.btnShowScores)
             Assert.Equal(3, shown.Count)
             Assert.StartsWith("Dice rolls are 4d6", shown(0))
-            Dim rolls = shown(1).Split({vbNewLine}, StringSplitOptions.None).Select(AddressOf Integer.Parse)
-            Assert.Equal(6, rolls.Count)
+            Dim rolls = shown(1).Split({vbNewLine}, StringSplitOptions.None).Select(AddressOf Integer.Parse).ToArray()
+            Assert.Equal(6, rolls.Length)
             Assert.All(rolls, Sub(roll) Assert.InRange(roll, 3, 18))
             Assert.Equal(Step2Note, shown(2))
         Next

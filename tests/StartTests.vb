@@ -1,3 +1,4 @@
+' Mono's Windows Forms crashed the test host when two tests drove forms at once, so tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests
