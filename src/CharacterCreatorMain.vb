@@ -26,24 +26,23 @@ Continue to Step 2")
             'get 6 random rolls
             Randomize()
             Dim w As Integer
-            ' Rnd returns a value in [0, 1), so each result falls between 3 and 18. For example,
-            ' Rnd 0.5 gives Int(8) + 3 = 11.
-            w = Int(Rnd() * 16) + 3
+            ' Each score is four six-sided dice less the smallest, so it falls between 3 and 18.
+            w = RollAbilityScore()
             w = w.ToString
             Dim x As Integer
-            x = Int(Rnd() * 16) + 3
+            x = RollAbilityScore()
             x = x.ToString
             Dim y As Integer
-            y = Int(Rnd() * 16) + 3
+            y = RollAbilityScore()
             y = y.ToString
             Dim z As Integer
-            z = Int(Rnd() * 16) + 3
+            z = RollAbilityScore()
             z = z.ToString
             Dim a As Integer
-            a = Int(Rnd() * 16) + 3
+            a = RollAbilityScore()
             a = a.ToString
             Dim b As Integer
-            b = Int(Rnd() * 16) + 3
+            b = RollAbilityScore()
             b = b.ToString
 
             MessageBox.Show("Dice rolls are 4d6, take away the smallest, and add the other 3.
@@ -59,16 +58,30 @@ Click 'Ok' to get your dice roll scores, then continue to Step 2.")
     End Sub
 
     ''' <summary>
+    ''' Rolls four six-sided dice and adds the highest three, as the dice roll message says.
+    ''' </summary>
+    Private Function RollAbilityScore() As Integer
+        Dim total As Integer = 0
+        Dim smallest As Integer = 6
+        For i = 1 To 4
+            Dim roll As Integer = Int(Rnd() * 6) + 1
+            total = total + roll
+            smallest = Math.Min(smallest, roll)
+        Next
+        Return total - smallest
+    End Function
+
+    ''' <summary>
     ''' Shows the background, class and race messages in that order. Each group is its own If chain,
     ''' so a group with nothing selected shows nothing. Only the race branch changes the score
     ''' boxes.
     ''' </summary>
     Private Sub btnStart_Click(sender As Object, e As EventArgs) Handles btnStart.Click
         'notify the user, if they haven't filled out any of the ability score text boxes, to do so before continuing
-        If txtStrength.Text = "" Or txtDexterity.Text = "" Or txtConstitution.Text = "" Or txtIntelligence.Text = "" Or txtWisdom.Text = "" Or txtCharisma.Text = "" Then
+        If Not Integer.TryParse(txtStrength.Text, Nothing) Or Not Integer.TryParse(txtDexterity.Text, Nothing) Or Not Integer.TryParse(txtConstitution.Text, Nothing) Or Not Integer.TryParse(txtIntelligence.Text, Nothing) Or Not Integer.TryParse(txtWisdom.Text, Nothing) Or Not Integer.TryParse(txtCharisma.Text, Nothing) Then
             MessageBox.Show("You must fill out Step 2 before continuing!")
-            ' Leaving here keeps Convert.ToInt32 from being called on empty text, and no racial
-            ' bonus is applied.
+            ' Leaving here keeps Convert.ToInt32 from being called on text that is not a whole
+            ' number, and no racial bonus is applied.
             Exit Sub
         End If
 
@@ -265,8 +278,7 @@ On the spellcasting page, Intelligence is your class and
             dwarfChoice = InputBox("Mountain or Hill:")
             If dwarfChoice = "Mountain" Then
                 Dim Strength As Integer
-                ' The box must still hold a bare number. After Final Scores+Mods it holds text
-                ' like "15 +2", and this conversion throws.
+                ' The check at the top of Start leaves only whole numbers in the boxes here.
                 Strength = Convert.ToInt32(txtStrength.Text) + 2
                 txtStrength.Text = Strength.ToString
                 MessageBox.Show("You have proficiency with light and medium armor")
@@ -376,10 +388,14 @@ In 'Other Proficiencies', you are proficient in
 
     ''' <summary>
     ''' Replaces each box with the score followed by its modifier, for example "15 +2". The boxes
-    ''' then no longer hold plain numbers, so clicking this or Start again fails until Clear All is
-    ''' used.
+    ''' then no longer hold plain numbers, so clicking this or Start again only asks for Step 2 until
+    ''' Clear All is used.
     ''' </summary>
     Private Sub btnFinal_Click(sender As Object, e As EventArgs) Handles btnFinal.Click
+        If Not Integer.TryParse(txtStrength.Text, Nothing) Or Not Integer.TryParse(txtDexterity.Text, Nothing) Or Not Integer.TryParse(txtConstitution.Text, Nothing) Or Not Integer.TryParse(txtIntelligence.Text, Nothing) Or Not Integer.TryParse(txtWisdom.Text, Nothing) Or Not Integer.TryParse(txtCharisma.Text, Nothing) Then
+            MessageBox.Show("You must fill out Step 2 before continuing!")
+            Exit Sub
+        End If
         Dim strV As Integer
         strV = Convert.ToInt32(txtStrength.Text)
         Dim strMod As Double
@@ -387,37 +403,37 @@ In 'Other Proficiencies', you are proficient in
         ' infinity. So 15 gives 2.5, then 2. A score of 9 gives -0.5, then -1, where the \
         ' operator would give 0.
         strMod = Int((strV - 10) / 2)
-        txtStrength.Text = strV.ToString & " +" & strMod.ToString
+        txtStrength.Text = strV.ToString & " " & strMod.ToString("+0;-0")
 
         Dim dexV As Integer
         dexV = Convert.ToInt32(txtDexterity.Text)
         Dim dexMod As Double
         dexMod = Int((dexV - 10) / 2)
-        txtDexterity.Text = dexV.ToString & " +" & dexMod.ToString
+        txtDexterity.Text = dexV.ToString & " " & dexMod.ToString("+0;-0")
 
         Dim conV As Integer
         conV = Convert.ToInt32(txtConstitution.Text)
         Dim conMod As Double
         conMod = Int((conV - 10) / 2)
-        txtConstitution.Text = conV.ToString & " +" & conMod.ToString
+        txtConstitution.Text = conV.ToString & " " & conMod.ToString("+0;-0")
 
         Dim intV As Integer
         intV = Convert.ToInt32(txtIntelligence.Text)
         Dim intMod As Double
         intMod = Int((intV - 10) / 2)
-        txtIntelligence.Text = intV.ToString & " +" & intMod.ToString
+        txtIntelligence.Text = intV.ToString & " " & intMod.ToString("+0;-0")
 
         Dim wisV As Integer
         wisV = Convert.ToInt32(txtWisdom.Text)
         Dim wisMod As Double
         wisMod = Int((wisV - 10) / 2)
-        txtWisdom.Text = wisV.ToString & " +" & wisMod.ToString
+        txtWisdom.Text = wisV.ToString & " " & wisMod.ToString("+0;-0")
 
         Dim chaV As Integer
         chaV = Convert.ToInt32(txtCharisma.Text)
         Dim chaMod As Double
         chaMod = Int((chaV - 10) / 2)
-        txtCharisma.Text = chaV.ToString & " +" & chaMod.ToString
+        txtCharisma.Text = chaV.ToString & " " & chaMod.ToString("+0;-0")
     End Sub
 
     ''' <summary>

@@ -82,10 +82,15 @@ Public Class FormTests
         Assert.All(Scores(), Sub(score) Assert.Equal("", score))
     End Sub
 
+    ''' <summary>
+    ''' Four dice less the smallest average about 12.2; over 300 scores the average stays well above
+    ''' 11.4, where 3 to 18 drawn evenly would average 10.5.
+    ''' </summary>
     <Fact>
     Public Sub DiceRollsGiveSixScoresFrom3To18()
         Check("rdbDiceRoll")
-        For i = 1 To 20
+        Dim all As New List(Of Integer)
+        For i = 1 To 50
             Dim shown = Click(form.btnShowScores)
             Assert.Equal(3, shown.Count)
             Assert.StartsWith("Dice rolls are 4d6", shown(0))
@@ -93,15 +98,29 @@ Public Class FormTests
             Assert.Equal(6, rolls.Length)
             Assert.All(rolls, Sub(roll) Assert.InRange(roll, 3, 18))
             Assert.Equal(Step2Note, shown(2))
+            all.AddRange(rolls)
         Next
+        Assert.InRange(all.Average(), 11.4, 13.1)
     End Sub
 
     <Fact>
-    Public Sub StartWithAnEmptyBoxOnlyAsksForStep2()
-        Type("15", "14", "13", "", "10", "8")
+    Public Sub DiceRollsDifferEachStartOfTheProgram()
+        Check("rdbDiceRoll")
+        Rnd(-1)
+        Dim first = Click(form.btnShowScores)(1)
+        Rnd(-1)
+        Assert.NotEqual(first, Click(form.btnShowScores)(1))
+    End Sub
+
+    <Theory>
+    <InlineData("btnStart", "")>
+    <InlineData("btnStart", "12 +1")>
+    <InlineData("btnFinal", "")>
+    Public Sub StartOrFinalWithABoxNotAWholeNumberOnlyAsksForStep2(button As String, score As String)
+        Type("15", "14", "13", score, "10", "8")
         Check("rdbHuman", "rdbBard", "rdbAcolyte")
-        Assert.Equal({"You must fill out Step 2 before continuing!"}, Click(form.btnStart))
-        Assert.Equal({"15", "14", "13", "", "10", "8"}, Scores())
+        Assert.Equal({"You must fill out Step 2 before continuing!"}, Click(form.Controls.Find(button, True).Single()))
+        Assert.Equal({"15", "14", "13", score, "10", "8"}, Scores())
     End Sub
 
     <Fact>
@@ -150,7 +169,7 @@ Public Class FormTests
     Public Sub FinalWritesEachScoreWithItsModifier()
         Type("15", "14", "11", "10", "9", "3")
         Assert.Empty(Click(form.btnFinal))
-        Assert.Equal({"15 +2", "14 +2", "11 +0", "10 +0", "9 +-1", "3 +-4"}, Scores())
+        Assert.Equal({"15 +2", "14 +2", "11 +0", "10 +0", "9 -1", "3 -4"}, Scores())
     End Sub
 
     <Fact>
