@@ -72,13 +72,20 @@ Click 'Ok' to get your dice roll scores, then continue to Step 2.")
     End Function
 
     ''' <summary>
+    ''' True when all six score boxes hold whole numbers, which Start and Final both need.
+    ''' </summary>
+    Private Function ScoresAreWholeNumbers() As Boolean
+        Return Integer.TryParse(txtStrength.Text, Nothing) And Integer.TryParse(txtDexterity.Text, Nothing) And Integer.TryParse(txtConstitution.Text, Nothing) And Integer.TryParse(txtIntelligence.Text, Nothing) And Integer.TryParse(txtWisdom.Text, Nothing) And Integer.TryParse(txtCharisma.Text, Nothing)
+    End Function
+
+    ''' <summary>
     ''' Shows the background, class and race messages in that order. Each group is its own If chain,
     ''' so a group with nothing selected shows nothing. Only the race branch changes the score
     ''' boxes.
     ''' </summary>
     Private Sub btnStart_Click(sender As Object, e As EventArgs) Handles btnStart.Click
         'notify the user, if they haven't filled out any of the ability score text boxes, to do so before continuing
-        If Not Integer.TryParse(txtStrength.Text, Nothing) Or Not Integer.TryParse(txtDexterity.Text, Nothing) Or Not Integer.TryParse(txtConstitution.Text, Nothing) Or Not Integer.TryParse(txtIntelligence.Text, Nothing) Or Not Integer.TryParse(txtWisdom.Text, Nothing) Or Not Integer.TryParse(txtCharisma.Text, Nothing) Then
+        If Not ScoresAreWholeNumbers() Then
             MessageBox.Show("You must fill out Step 2 before continuing!")
             ' Leaving here keeps Convert.ToInt32 from being called on text that is not a whole
             ' number, and no racial bonus is applied.
@@ -392,7 +399,7 @@ In 'Other Proficiencies', you are proficient in
     ''' Clear All is used.
     ''' </summary>
     Private Sub btnFinal_Click(sender As Object, e As EventArgs) Handles btnFinal.Click
-        If Not Integer.TryParse(txtStrength.Text, Nothing) Or Not Integer.TryParse(txtDexterity.Text, Nothing) Or Not Integer.TryParse(txtConstitution.Text, Nothing) Or Not Integer.TryParse(txtIntelligence.Text, Nothing) Or Not Integer.TryParse(txtWisdom.Text, Nothing) Or Not Integer.TryParse(txtCharisma.Text, Nothing) Then
+        If Not ScoresAreWholeNumbers() Then
             MessageBox.Show("You must fill out Step 2 before continuing!")
             Exit Sub
         End If
