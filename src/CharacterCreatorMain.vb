@@ -28,22 +28,16 @@ Continue to Step 2")
             Dim w As Integer
             ' Each score is four six-sided dice less the smallest, so it falls between 3 and 18.
             w = RollAbilityScore()
-            w = w.ToString
             Dim x As Integer
             x = RollAbilityScore()
-            x = x.ToString
             Dim y As Integer
             y = RollAbilityScore()
-            y = y.ToString
             Dim z As Integer
             z = RollAbilityScore()
-            z = z.ToString
             Dim a As Integer
             a = RollAbilityScore()
-            a = a.ToString
             Dim b As Integer
             b = RollAbilityScore()
-            b = b.ToString
 
             MessageBox.Show("Dice rolls are 4d6, take away the smallest, and add the other 3.
 Click 'Ok' to get your dice roll scores, then continue to Step 2.")
