@@ -25,24 +25,24 @@ Continue to Step 2")
         ElseIf rdbDiceRoll.Checked = True Then
             'get 6 random rolls
             Randomize()
-            Dim w As Integer
+            Dim roll1 As Integer
             ' Each score is four six-sided dice less the smallest, so it falls between 3 and 18.
-            w = RollAbilityScore()
-            Dim x As Integer
-            x = RollAbilityScore()
-            Dim y As Integer
-            y = RollAbilityScore()
-            Dim z As Integer
-            z = RollAbilityScore()
-            Dim a As Integer
-            a = RollAbilityScore()
-            Dim b As Integer
-            b = RollAbilityScore()
+            roll1 = RollAbilityScore()
+            Dim roll2 As Integer
+            roll2 = RollAbilityScore()
+            Dim roll3 As Integer
+            roll3 = RollAbilityScore()
+            Dim roll4 As Integer
+            roll4 = RollAbilityScore()
+            Dim roll5 As Integer
+            roll5 = RollAbilityScore()
+            Dim roll6 As Integer
+            roll6 = RollAbilityScore()
 
             MessageBox.Show("Dice rolls are 4d6, take away the smallest, and add the other 3.
 Click 'Ok' to get your dice roll scores, then continue to Step 2.")
             ' The & operator turns each integer into text, giving one score per line.
-            MessageBox.Show(w & vbNewLine & x & vbNewLine & y & vbNewLine & z & vbNewLine & a & vbNewLine & b)
+            MessageBox.Show(roll1 & vbNewLine & roll2 & vbNewLine & roll3 & vbNewLine & roll4 & vbNewLine & roll5 & vbNewLine & roll6)
             'if the user wants to predetermine the scores on their own
         ElseIf rdbPredetermine.Checked = True Then
             MessageBox.Show("Continue to Step 2")
